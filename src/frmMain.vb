@@ -38,6 +38,7 @@ Public Class frmMain
         x = New frmSplash
         x.Show()
         x.Update()
+        Application.DoEvents()
         Threading.Thread.Sleep(3000)
         x.Close()
         Me.Visible = True
