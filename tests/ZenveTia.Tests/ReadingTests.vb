@@ -63,9 +63,9 @@ Public Class ReadingTests
         CloseModals(Sub() f.cmdOpenFileDialog.PerformClick())
         Assert.Equal(logFile, f.txtLogFile.Text)
 
-        ReadNow("85.2")
-        f.chkLogReadings.Checked = True
         File.WriteAllText(logFile, "kept" & vbCrLf)
+        ReadNow(Nothing)
+        f.chkLogReadings.Checked = True
         ReadNow("85.2")
         ReadNow("70")
         Dim lines = File.ReadAllLines(logFile)
