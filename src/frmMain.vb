@@ -1,6 +1,7 @@
 Imports System.Net.Mail
 Imports System.IO
 Imports System.Runtime.InteropServices
+Imports System.Security.Cryptography
 
 Public Class frmMain
     Private x As New ThermoUSB()
@@ -324,7 +325,8 @@ Public Class frmMain
         dsRow.MailSubject = txtMailSubject.Text
         dsRow.MailAuth = chkAuthentication.Checked.ToString
         dsRow.MailUserName = txtMailUserName.Text
-        dsRow.MailPassword = txtMailPassword.Text
+        ' The password is kept protected for the current user, not as plain text.
+        dsRow.MailPassword = Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtMailPassword.Text), Nothing, DataProtectionScope.CurrentUser))
         dsRow.AlertThrottle = txtAlertThrottle.Text
 
         ds.Settings.AddSettingsRow(dsRow)
@@ -413,7 +415,12 @@ Public Class frmMain
                 End If
 
                 If dsRow.IsMailPasswordNull = False Then
-                    txtMailPassword.Text = dsRow.MailPassword
+                    ' A file saved before the password was protected holds it as plain text.
+                    Try
+                        txtMailPassword.Text = System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(dsRow.MailPassword), Nothing, DataProtectionScope.CurrentUser))
+                    Catch ex As Exception
+                        txtMailPassword.Text = dsRow.MailPassword
+                    End Try
                 End If
 
                 If dsRow.IsAlertThrottleNull = False Then

@@ -126,6 +126,7 @@ Public Class SettingsTests
         Assert.Empty(Apply())
         Assert.Equal("Settings Saved", f.lblStatus.Text)
         Assert.Equal(60, Field(f, "intCountDown"))
+        Assert.DoesNotContain("secret", File.ReadAllText(SettingsFile))
 
         Dim g = StartForm()
         g.TabControl1.SelectedIndex = 1
