@@ -15,6 +15,7 @@ Public Class frmMain
     Private LastReadDate As Date
     Private LastAlertDate As Date
     Private DemoMode As Boolean
+    Private ReadingFailed As Boolean
     ''' <summary>
     ''' Readings are held in memory only and are never written to the settings file.
     ''' </summary>
@@ -111,17 +112,19 @@ Public Class frmMain
 
         If intCountDown = 0 Then
             ' The timer is stopped while the blocking read runs, which includes a 2 second sleep,
-            ' and restarted once the countdown has been reset to the full interval.
+            ' and restarted once the countdown has been reset to the full interval, unless the
+            ' reading failed.
             Timer1.Enabled = False
             lblCountdown.Text = "Reading In Progress..."
             lblCountdown.ForeColor = Color.Red
             ' Repaints now so the "Reading In Progress..." text shows before the UI thread blocks
             ' in GetReading.
             Me.Refresh()
+            ReadingFailed = False
             GetReading()
             intCountDown = intPollInterval
             lblCountdown.ForeColor = Color.Black
-            Timer1.Enabled = True
+            Timer1.Enabled = Not ReadingFailed
         End If
 
         SetLabel(lblCountdown, intCountDown, 0)
@@ -280,6 +283,7 @@ Public Class frmMain
             ' what sets Timer1.Enabled back to True.
             MsgBox("Stopping the timer, there was an error, you will need to apply the settings to restart the timer.  Error: " & ex.Message, MsgBoxStyle.OkOnly, "Error")
             Timer1.Enabled = False
+            ReadingFailed = True
         End Try
 
     End Sub

@@ -94,5 +94,12 @@ Public Class ReadingTests
         Assert.Equal(1, DirectCast(f.dgReadings.DataSource, DataTable).Rows.Count)
         Assert.Equal("00:05:00", f.lblCountdown.Text)
         Assert.True(f.Timer1.Enabled)
+
+        f.chkLogReadings.Checked = True
+        f.txtLogFile.Text = Path.Combine(logFile, "readings.csv")
+        SetField(f, "intCountDown", 2)
+        Dim said = CloseModals(Sub() Pump(Function() DirectCast(f.dgReadings.DataSource, DataTable).Rows.Count = 2 AndAlso f.lblCountdown.Text = "00:05:00"))
+        Assert.StartsWith("Error: Stopping the timer", said.Single())
+        Assert.False(f.Timer1.Enabled)
     End Sub
 End Class
