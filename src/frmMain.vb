@@ -202,6 +202,7 @@ Public Class frmMain
             ' A handle below 1 means no probe was opened. The fixed value 72.5 is then used and
             ' still goes through range checks, alerts, logging and the tray icon.
             If sensor_handle < 1 Then
+                x.GoIO_Uninit()
                 DemoMode = True
                 LastReading = Math.Round(72.5, 3)
                 LastReadDate = Now()
@@ -275,6 +276,9 @@ Public Class frmMain
                 lblStatus.Text = "RUNNING IN DEMO MODE"
                 lblStatus.ForeColor = Color.Red
             Else
+                If lblStatus.Text = "RUNNING IN DEMO MODE" Then
+                    lblStatus.Text = ""
+                End If
                 lblStatus.ForeColor = Color.Black
             End If
 
@@ -571,6 +575,8 @@ Public Class frmMain
                 ' Set after each successful send, so a failure partway through still leaves the
                 ' throttle untouched for the recipients not yet reached.
                 LastAlertDate = Now()
+                oMailClient.Dispose()
+                oMM.Dispose()
             Next
         End If
     End Sub
@@ -595,15 +601,18 @@ Public Class frmMain
         NotifyIcon1.Icon = re
 
         DestroyIcon(iconHandle)
+        g.Dispose()
+        myfont.Dispose()
+        textBrush.Dispose()
+        iBmp.Dispose()
     End Sub
 
     Public Sub LogReading(ByVal strFile As String)
         ' Opens in append mode and creates the file if it is missing. Each line is date, unrounded
         ' Celsius, Fahrenheit, True or False.
-        Dim sw As New StreamWriter(strFile, True)
-
-        sw.WriteLine(LastReadDate & "," & ConvertToCelsius(LastReading) & "," & LastReading & "," & Analyze(LastReading).ToString)
-        sw.Close()
+        Using sw As New StreamWriter(strFile, True)
+            sw.WriteLine(LastReadDate & "," & ConvertToCelsius(LastReading) & "," & LastReading & "," & Analyze(LastReading).ToString)
+        End Using
     End Sub
 
 End Class
