@@ -4,7 +4,7 @@ Imports System.Runtime.InteropServices
 Imports System.Security.Cryptography
 
 Public Class frmMain
-    Private x As New ThermoUSB()
+    Private probe As New ThermoUSB()
     ''' <summary>
     ''' Settings are stored beside the executable as "&lt;full exe path&gt;.Settings".
     ''' </summary>
@@ -33,16 +33,16 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim x As frmSplash
+        Dim splash As frmSplash
 
         Me.Hide()
         ' Update paints the splash before the 3 second sleep blocks the UI thread.
-        x = New frmSplash
-        x.Show()
-        x.Update()
+        splash = New frmSplash
+        splash.Show()
+        splash.Update()
         Application.DoEvents()
         Threading.Thread.Sleep(3000)
-        x.Close()
+        splash.Close()
         Me.Visible = True
 
         LoadSettings()
@@ -188,21 +188,21 @@ Public Class frmMain
             paramId = New System.Text.StringBuilder(50)
 
             ' Intializing the device
-            x.GoIO_Init().ToString()
+            probe.GoIO_Init().ToString()
 
             ' Updating the list of available devices, adds the product id so it searches directly for the device
-            x.GoIO_UpdateListOfAvailableDevices(System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16)).ToString()
+            probe.GoIO_UpdateListOfAvailableDevices(System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16)).ToString()
 
             ' Gets the name of the first device found
-            x.GoIO_GetNthAvailableDeviceName(deviceName, 260, System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16), 0)
+            probe.GoIO_GetNthAvailableDeviceName(deviceName, 260, System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16), 0)
 
             Dim sensor_handle As Integer
-            sensor_handle = x.GoIO_Sensor_Open(deviceName, productID, deviceId, 0)
+            sensor_handle = probe.GoIO_Sensor_Open(deviceName, productID, deviceId, 0)
 
             ' A handle below 1 means no probe was opened. The fixed value 72.5 is then used and
             ' still goes through range checks, alerts, logging and the tray icon.
             If sensor_handle < 1 Then
-                x.GoIO_Uninit()
+                probe.GoIO_Uninit()
                 DemoMode = True
                 LastReading = Math.Round(72.5, 3)
                 LastReadDate = Now()
@@ -210,30 +210,30 @@ Public Class frmMain
                 DemoMode = False
 
                 ' Starts a single measurement
-                x.GoIO_Sensor_SendCmdAndGetResponse(sensor_handle, 24, 0, 0, 0, 0, 1000)
+                probe.GoIO_Sensor_SendCmdAndGetResponse(sensor_handle, 24, 0, 0, 0, 0, 1000)
 
                 ' Blocks the UI thread for 2 seconds before the latest raw measurement is fetched.
                 Sleep(2000)
 
-                rawmeasurement = x.GoIO_Sensor_GetLatestRawMeasurement(sensor_handle)
-                x.GoIO_Sensor_DDSMem_SetActiveCalPage(sensor_handle, 1)
+                rawmeasurement = probe.GoIO_Sensor_GetLatestRawMeasurement(sensor_handle)
+                probe.GoIO_Sensor_DDSMem_SetActiveCalPage(sensor_handle, 1)
 
-                x.GoIO_Sensor_DDSMem_GetCalPage(sensor_handle, 1, param0, param1, param2, paramId, 50)
+                probe.GoIO_Sensor_DDSMem_GetCalPage(sensor_handle, 1, param0, param1, param2, paramId, 50)
 
-                VoltageAtPin = x.GoIO_Sensor_ConvertToVoltage(sensor_handle, rawmeasurement)
-                val = x.GoIO_Sensor_CalibrateData(sensor_handle, VoltageAtPin)
+                VoltageAtPin = probe.GoIO_Sensor_ConvertToVoltage(sensor_handle, rawmeasurement)
+                val = probe.GoIO_Sensor_CalibrateData(sensor_handle, VoltageAtPin)
 
                 LastReading = Math.Round(val, 3)
                 LastReadDate = Now()
 
-                x.GoIO_Sensor_Close(sensor_handle)
-                x.GoIO_Uninit()
+                probe.GoIO_Sensor_Close(sensor_handle)
+                probe.GoIO_Uninit()
             End If
 
-            Dim blnAnalyze As Integer = 0
+            Dim intAnalyze As Integer = 0
 
             If Analyze(LastReading) = True Then
-                blnAnalyze = 1
+                intAnalyze = 1
             End If
 
             Dim strData(3) As String
@@ -243,7 +243,7 @@ Public Class frmMain
             strData(2) = Math.Round(LastReading, 3).ToString
             ' Stored as 1 or 0 to match the TrueValue "1" and FalseValue "0" of the TempAlert grid
             ' column.
-            strData(3) = blnAnalyze
+            strData(3) = intAnalyze
 
             dtReadings.Rows.Add(strData)
 
@@ -257,7 +257,7 @@ Public Class frmMain
 
             ' Alert runs before logging and the tray update. An exception from sending mail skips
             ' both and stops the timer.
-            If blnAnalyze > 0 Then
+            If intAnalyze > 0 Then
                 Alert()
             End If
 
