@@ -75,9 +75,7 @@ Public Class ThermoUSB
     End Function
 
     Public Function GoIO_Sensor_SendCmdAndGetResponse(ByVal handle As Integer, ByVal cmd As Integer, ByVal parms As Integer, ByVal parmbytes As Integer, ByVal respbuf As Integer, ByVal respbytes As Integer, ByVal timeout As Integer) As Integer
-        Dim ret As Integer
-        ret = GoIO.GoIO_Sensor_SendCmdAndGetResponse(handle, cmd, parms, parmbytes, respbuf, respbytes, timeout)
-        Return ret
+        Return GoIO.GoIO_Sensor_SendCmdAndGetResponse(handle, cmd, parms, parmbytes, respbuf, respbytes, timeout)
     End Function
 
     Public Function GoIO_Sensor_GetLatestRawMeasurement(ByVal handle As Integer) As Integer
@@ -101,9 +99,7 @@ Public Class ThermoUSB
     ''' caller.
     ''' </summary>
     Public Function GoIO_Sensor_DDSMem_GetCalPage(ByVal handle As Integer, ByVal calpageindex As Integer, ByRef coea As Double, ByRef coeb As Double, ByRef coec As Double, ByVal output As StringBuilder, ByVal units As Short) As Integer
-        Dim ret As Integer
-        ret = GoIO.GoIO_Sensor_DDSMem_GetCalPage(handle, calpageindex, coea, coeb, coec, output, units)
-        Return ret
+        Return GoIO.GoIO_Sensor_DDSMem_GetCalPage(handle, calpageindex, coea, coeb, coec, output, units)
     End Function
 
 End Class

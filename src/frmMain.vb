@@ -68,7 +68,7 @@ Public Class frmMain
     End Sub
 
     Private Sub cmdOpenFileDialog_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOpenFileDialog.Click
-        Dim dr As New DialogResult
+        Dim dr As DialogResult
 
         dr = SaveFileDialog1.ShowDialog()
 
@@ -188,10 +188,10 @@ Public Class frmMain
             paramId = New System.Text.StringBuilder(50)
 
             ' Intializing the device
-            probe.GoIO_Init().ToString()
+            probe.GoIO_Init()
 
             ' Updating the list of available devices, adds the product id so it searches directly for the device
-            probe.GoIO_UpdateListOfAvailableDevices(System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16)).ToString()
+            probe.GoIO_UpdateListOfAvailableDevices(System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16))
 
             ' Gets the name of the first device found
             probe.GoIO_GetNthAvailableDeviceName(deviceName, 260, System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16), 0)
@@ -314,7 +314,6 @@ Public Class frmMain
     Public Sub SaveSettings()
         Dim ds As New dsSettings
         Dim dsRow As dsSettings.SettingsRow = ds.Settings.NewSettingsRow()
-        Dim dsRecipient As dsSettings.RecipientsRow
         Dim strRecipient As String
 
         ' Booleans are saved as "True" or "False" text and converted back when assigned to Checked
@@ -340,9 +339,6 @@ Public Class frmMain
         ds.Settings.AddSettingsRow(dsRow)
 
         For Each strRecipient In lstRecipients.Items
-            dsRecipient = ds.Recipients.NewRecipientsRow()
-            dsRecipient.EmailAddress = strRecipient
-
             ds.Recipients.AddRecipientsRow(strRecipient)
         Next
 
@@ -589,10 +585,9 @@ Public Class frmMain
         Dim g As Graphics = Graphics.FromImage(iBmp)
         Dim iconHandle As IntPtr
         Dim re As Icon
-        Dim s As String = strRead
 
         myfont = New Font("Arial", 10)
-        g.DrawString(s, myfont, textBrush, 0, 0)
+        g.DrawString(strRead, myfont, textBrush, 0, 0)
 
         ' GetHicon creates a native icon handle that Icon.FromHandle does not take ownership of,
         ' so the handle is released with DestroyIcon.
