@@ -175,29 +175,29 @@ Public Class frmMain
         Dim val As Double
         Dim VoltageAtPin As Double
         Dim rawmeasurement As Integer
-        Dim productID As Integer
-        Dim deviceId As Integer
+        Dim vendorId As Integer
+        Dim productId As Integer
         Dim deviceName As System.Text.StringBuilder
         Dim param0 As Double, param1 As Double, param2 As Double
         Dim paramId As System.Text.StringBuilder
 
         Try
             deviceName = New System.Text.StringBuilder(260)
-            productID = System.Convert.ToInt32("08F7", 16) 'Vendor ID for USB = 08F7
-            deviceId = System.Convert.ToInt32("0002", 16) ' Gets the temperature
+            vendorId = System.Convert.ToInt32("08F7", 16) 'Vendor ID for USB = 08F7
+            productId = System.Convert.ToInt32("0002", 16) ' Gets the temperature
             paramId = New System.Text.StringBuilder(50)
 
             ' Intializing the device
             probe.GoIO_Init()
 
             ' Updating the list of available devices, adds the product id so it searches directly for the device
-            probe.GoIO_UpdateListOfAvailableDevices(System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16))
+            probe.GoIO_UpdateListOfAvailableDevices(vendorId, productId)
 
             ' Gets the name of the first device found
-            probe.GoIO_GetNthAvailableDeviceName(deviceName, 260, System.Convert.ToInt32("08F7", 16), System.Convert.ToInt32("0002", 16), 0)
+            probe.GoIO_GetNthAvailableDeviceName(deviceName, 260, vendorId, productId, 0)
 
             Dim sensor_handle As Integer
-            sensor_handle = probe.GoIO_Sensor_Open(deviceName, productID, deviceId, 0)
+            sensor_handle = probe.GoIO_Sensor_Open(deviceName, vendorId, productId, 0)
 
             ' A handle below 1 means no probe was opened. The fixed value 72.5 is then used and
             ' still goes through range checks, alerts, logging and the tray icon.
@@ -305,8 +305,8 @@ Public Class frmMain
     Public Function ConvertToCelsius(ByVal f As Double) As Double
         Dim c As Double
 
-        ' 0.5555… is 5/9, so 72.5 F gives 40.5 * 5/9 = 22.5 C.
-        c = 0.5555555555555556 * (f - 32)
+        ' 72.5 F gives 40.5 * 5/9 = 22.5 C.
+        c = 5 / 9 * (f - 32)
 
         Return c
     End Function
